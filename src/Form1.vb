@@ -62,7 +62,7 @@ Public Class Form1
     End Sub
 
     Private Sub HistoryButton_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles HistoryButton.Click
-        MyForms.Forms.Form3.Show()
+        My.Forms.Add.Show()
     End Sub
 
     Sub UpdateMoney()
@@ -90,7 +90,7 @@ Public Class Form1
     End Sub
 
     Private Sub ViewButton_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ViewButton.Click
-        MyForms.Forms.Form2.Show()
+        My.Forms.Form2.Show()
     End Sub
 
 
