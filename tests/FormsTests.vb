@@ -1,5 +1,3 @@
-Imports MySavings
-
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
 ' Each test drives the program's own forms as My.Forms creates them, with the stored item set first.
@@ -22,8 +20,15 @@ Public Class FormsTests
         ItemStore.GetInstance().SavedAmount = saved
     End Sub
 
+    ' The program's forms, as My.Forms makes them.
+    Private Shared ReadOnly Property Forms() As Global.MySavings.My.MyProject.MyForms
+        Get
+            Return Global.MySavings.My.MyProject.Forms
+        End Get
+    End Property
+
     Private Shared Function ShownForm1() As Form1
-        Dim main = Global.MySavings.My.MyProject.Forms.Form1
+        Dim main = Forms.Form1
         main.Show()
         Return main
     End Function
@@ -100,7 +105,7 @@ Public Class FormsTests
         Store("Velo", 200, 150)
         Dim main = ShownForm1()
         main.HistoryButton.PerformClick()
-        Dim add = Global.MySavings.My.MyProject.Forms.Add
+        Dim add = Forms.Add
         add.AmountInput.Value = 80
         Assert.Contains("il vous reste 30€.", Answer(DialogResult.OK, AddressOf add.OkButton.PerformClick))
         Assert.Equal(100, main.ProgressIndicator.Value)
@@ -119,7 +124,7 @@ Public Class FormsTests
         Store("Velo", 200, 50)
         Dim main = ShownForm1()
         main.HistoryButton.PerformClick()
-        Dim add = Global.MySavings.My.MyProject.Forms.Add
+        Dim add = Forms.Add
         Assert.True(add.Visible)
         add.AmountInput.Value = 30
         add.OkButton.PerformClick()
@@ -129,7 +134,7 @@ Public Class FormsTests
         Assert.False(add.Visible)
 
         main.HistoryButton.PerformClick()
-        add = Global.MySavings.My.MyProject.Forms.Add
+        add = Forms.Add
         add.AmountInput.Value = 30
         add.CancelButton.PerformClick()
         Assert.Equal(80D, ItemStore.GetInstance().SavedAmount)
@@ -141,7 +146,7 @@ Public Class FormsTests
         Store("Velo", 200, 50)
         Dim main = ShownForm1()
         main.ViewButton.PerformClick()
-        Dim goal = Global.MySavings.My.MyProject.Forms.Form2
+        Dim goal = Forms.Form2
         Assert.True(goal.Visible)
         Assert.Equal("Objet : Velo", goal.ItemLabel.Text)
         Assert.Equal("Coût : 200", goal.CostLabel.Text)
@@ -151,7 +156,7 @@ Public Class FormsTests
 
         ItemStore.GetInstance().SavedAmount = 200
         main.ViewButton.PerformClick()
-        Assert.Equal("Objectif atteint.", Global.MySavings.My.MyProject.Forms.Form2.RemainingLabel.Text)
+        Assert.Equal("Objectif atteint.", Forms.Form2.RemainingLabel.Text)
     End Sub
 
     <Fact>
@@ -189,8 +194,8 @@ Public Class FormsTests
         Assert.Equal(50D, ItemStore.GetInstance().SavedAmount)
 
         main.HistoryButton.PerformClick()
-        Global.MySavings.My.MyProject.Forms.Add.AmountInput.Value = 30
-        Global.MySavings.My.MyProject.Forms.Add.OkButton.PerformClick()
+        Forms.Add.AmountInput.Value = 30
+        Forms.Add.OkButton.PerformClick()
         ItemStore.GetInstance().SavedAmount = 0
         ItemStore.GetInstance().Reload()
         Assert.Equal(80D, ItemStore.GetInstance().SavedAmount)
