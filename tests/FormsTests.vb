@@ -33,6 +33,14 @@ Public Class FormsTests
         Return main
     End Function
 
+    ' Fills the item entry with Velo, 200 and 50 saved, then clicks «Valider».
+    Private Shared Sub DefineVelo(ByVal main As Form1)
+        main.NameTextBox.Text = "Velo"
+        main.CostInput.Value = 200
+        main.SavedInput.Value = 50
+        main.SaveButton.PerformClick()
+    End Sub
+
     ' Runs the action, answers the message box it opens and returns the box's texts.
     Private Shared Function Answer(ByVal result As DialogResult, ByVal action As Action) As String
         Dim text As String = Nothing
@@ -72,10 +80,7 @@ Public Class FormsTests
     <Fact>
     Public Sub ValiderStoresTheItemAndShowsIt()
         Dim main = ShownForm1()
-        main.NameTextBox.Text = "Velo"
-        main.CostInput.Value = 200
-        main.SavedInput.Value = 50
-        main.SaveButton.PerformClick()
+        DefineVelo(main)
 
         Assert.Equal("Velo", ItemStore.GetInstance().ItemName)
         Assert.Equal(200D, ItemStore.GetInstance().Cost)
@@ -183,10 +188,7 @@ Public Class FormsTests
     <Fact>
     Public Sub TheItemAndSavingsAreKeptForTheNextStart()
         Dim main = ShownForm1()
-        main.NameTextBox.Text = "Velo"
-        main.CostInput.Value = 200
-        main.SavedInput.Value = 50
-        main.SaveButton.PerformClick()
+        DefineVelo(main)
         Store(String.Empty, 0, 0)
         ItemStore.GetInstance().Reload()
         Assert.Equal("Velo", ItemStore.GetInstance().ItemName)
