@@ -51,6 +51,7 @@ Public Class Form1
     End Sub
 
     Private Sub CloseButton_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles CloseButton.Click
+        SavedInput.Value = ItemStore.GetInstance().SavedAmount
         ItemPanel.Hide()
     End Sub
 

@@ -174,6 +174,14 @@ Public Class FormsTests
         Assert.Equal(200D, main.CostInput.Value)
         main.ExitButton.PerformClick()
         Assert.True(main.ItemPanel.Visible)
+
+        ' What «Ajouter» added is in the entry, so «Valider» keeps it.
+        main.HistoryButton.PerformClick()
+        Forms.Add.AmountInput.Value = 30
+        Forms.Add.OkButton.PerformClick()
+        main.CloseButton.PerformClick()
+        main.SaveButton.PerformClick()
+        Assert.Equal(80D, ItemStore.GetInstance().SavedAmount)
     End Sub
 
     <Fact>
