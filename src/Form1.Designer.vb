@@ -37,7 +37,7 @@ Partial Class Form1
         Me.ResetButton = New System.Windows.Forms.Button()
         Me.CloseButton = New System.Windows.Forms.Button()
         Me.ViewButton = New System.Windows.Forms.Button()
-        Me.HistoryButton = New System.Windows.Forms.Button()
+        Me.AddButton = New System.Windows.Forms.Button()
         Me.PercentLabel = New System.Windows.Forms.Label()
         Me.ProgressIndicator = New System.Windows.Forms.ProgressBar()
         Me.SavedLabel = New System.Windows.Forms.Label()
@@ -147,7 +147,7 @@ Partial Class Form1
         Me.ActionGroup.Controls.Add(Me.ResetButton)
         Me.ActionGroup.Controls.Add(Me.CloseButton)
         Me.ActionGroup.Controls.Add(Me.ViewButton)
-        Me.ActionGroup.Controls.Add(Me.HistoryButton)
+        Me.ActionGroup.Controls.Add(Me.AddButton)
         Me.ActionGroup.Controls.Add(Me.PercentLabel)
         Me.ActionGroup.Controls.Add(Me.ProgressIndicator)
         Me.ActionGroup.Controls.Add(Me.SavedLabel)
@@ -187,14 +187,14 @@ Partial Class Form1
         Me.ViewButton.Text = "Objectif"
         Me.ViewButton.UseVisualStyleBackColor = True
         '
-        'HistoryButton
+        'AddButton
         '
-        Me.HistoryButton.Location = New System.Drawing.Point(12, 119)
-        Me.HistoryButton.Name = "HistoryButton"
-        Me.HistoryButton.Size = New System.Drawing.Size(108, 27)
-        Me.HistoryButton.TabIndex = 4
-        Me.HistoryButton.Text = "Ajouter"
-        Me.HistoryButton.UseVisualStyleBackColor = True
+        Me.AddButton.Location = New System.Drawing.Point(12, 119)
+        Me.AddButton.Name = "AddButton"
+        Me.AddButton.Size = New System.Drawing.Size(108, 27)
+        Me.AddButton.TabIndex = 4
+        Me.AddButton.Text = "Ajouter"
+        Me.AddButton.UseVisualStyleBackColor = True
         '
         'PercentLabel
         '
@@ -266,7 +266,7 @@ Partial Class Form1
     Friend WithEvents ItemPanel As System.Windows.Forms.Panel
     Friend WithEvents ActionGroup As System.Windows.Forms.GroupBox
     Friend WithEvents ViewButton As System.Windows.Forms.Button
-    Friend WithEvents HistoryButton As System.Windows.Forms.Button
+    Friend WithEvents AddButton As System.Windows.Forms.Button
     Friend WithEvents PercentLabel As System.Windows.Forms.Label
     Friend WithEvents ProgressIndicator As System.Windows.Forms.ProgressBar
     Friend WithEvents SavedLabel As System.Windows.Forms.Label

@@ -62,7 +62,7 @@ Public Class Form1
         End If
     End Sub
 
-    Private Sub HistoryButton_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles HistoryButton.Click
+    Private Sub AddButton_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles AddButton.Click
         My.Forms.Add.Show()
     End Sub
 

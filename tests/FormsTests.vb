@@ -109,7 +109,7 @@ Public Class FormsTests
     Public Sub GoalReachedIsAnnouncedWithWhatIsLeftOver()
         Store("Velo", 200, 150)
         Dim main = ShownForm1()
-        main.HistoryButton.PerformClick()
+        main.AddButton.PerformClick()
         Dim add = Forms.Add
         add.AmountInput.Value = 80
         Assert.Contains("il vous reste 30€.", Answer(DialogResult.OK, AddressOf add.OkButton.PerformClick))
@@ -128,7 +128,7 @@ Public Class FormsTests
     Public Sub AjouterAddsTheAmountOnContinueAndNothingOnCancel()
         Store("Velo", 200, 50)
         Dim main = ShownForm1()
-        main.HistoryButton.PerformClick()
+        main.AddButton.PerformClick()
         Dim add = Forms.Add
         Assert.True(add.Visible)
         add.AmountInput.Value = 30
@@ -138,7 +138,7 @@ Public Class FormsTests
         Assert.Equal("40 % objectifs atteints", main.PercentLabel.Text)
         Assert.False(add.Visible)
 
-        main.HistoryButton.PerformClick()
+        main.AddButton.PerformClick()
         add = Forms.Add
         add.AmountInput.Value = 30
         add.CancelButton.PerformClick()
@@ -176,7 +176,7 @@ Public Class FormsTests
         Assert.True(main.ItemPanel.Visible)
 
         ' What «Ajouter» added is in the entry, so «Valider» keeps it.
-        main.HistoryButton.PerformClick()
+        main.AddButton.PerformClick()
         Forms.Add.AmountInput.Value = 30
         Forms.Add.OkButton.PerformClick()
         main.CloseButton.PerformClick()
@@ -203,7 +203,7 @@ Public Class FormsTests
         Assert.Equal(200D, ItemStore.GetInstance().Cost)
         Assert.Equal(50D, ItemStore.GetInstance().SavedAmount)
 
-        main.HistoryButton.PerformClick()
+        main.AddButton.PerformClick()
         Forms.Add.AmountInput.Value = 30
         Forms.Add.OkButton.PerformClick()
         ItemStore.GetInstance().SavedAmount = 0
