@@ -28,8 +28,8 @@ Partial Class Form1
         Me.CostInput = New System.Windows.Forms.NumericUpDown()
         Me.ExitButton = New System.Windows.Forms.Button()
         Me.SaveButton = New System.Windows.Forms.Button()
-        Me.HintLabel = New System.Windows.Forms.Label()
-        Me.NameLabel = New System.Windows.Forms.Label()
+        Me.SavedInputLabel = New System.Windows.Forms.Label()
+        Me.CostInputLabel = New System.Windows.Forms.Label()
         Me.NameTextBox = New System.Windows.Forms.TextBox()
         Me.ItemLabel = New System.Windows.Forms.Label()
         Me.ItemPanel = New System.Windows.Forms.Panel()
@@ -55,8 +55,8 @@ Partial Class Form1
         Me.ItemGroup.Controls.Add(Me.CostInput)
         Me.ItemGroup.Controls.Add(Me.ExitButton)
         Me.ItemGroup.Controls.Add(Me.SaveButton)
-        Me.ItemGroup.Controls.Add(Me.HintLabel)
-        Me.ItemGroup.Controls.Add(Me.NameLabel)
+        Me.ItemGroup.Controls.Add(Me.SavedInputLabel)
+        Me.ItemGroup.Controls.Add(Me.CostInputLabel)
         Me.ItemGroup.Controls.Add(Me.NameTextBox)
         Me.ItemGroup.Controls.Add(Me.ItemLabel)
         Me.ItemGroup.Font = New System.Drawing.Font("Microsoft Sans Serif", 10.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -99,23 +99,23 @@ Partial Class Form1
         Me.SaveButton.Text = "Valider"
         Me.SaveButton.UseVisualStyleBackColor = True
         '
-        'HintLabel
+        'SavedInputLabel
         '
-        Me.HintLabel.AutoSize = True
-        Me.HintLabel.Location = New System.Drawing.Point(6, 168)
-        Me.HintLabel.Name = "HintLabel"
-        Me.HintLabel.Size = New System.Drawing.Size(225, 17)
-        Me.HintLabel.TabIndex = 5
-        Me.HintLabel.Text = "Deja économisé"
+        Me.SavedInputLabel.AutoSize = True
+        Me.SavedInputLabel.Location = New System.Drawing.Point(6, 168)
+        Me.SavedInputLabel.Name = "SavedInputLabel"
+        Me.SavedInputLabel.Size = New System.Drawing.Size(225, 17)
+        Me.SavedInputLabel.TabIndex = 5
+        Me.SavedInputLabel.Text = "Deja économisé"
         '
-        'NameLabel
+        'CostInputLabel
         '
-        Me.NameLabel.AutoSize = True
-        Me.NameLabel.Location = New System.Drawing.Point(6, 102)
-        Me.NameLabel.Name = "NameLabel"
-        Me.NameLabel.Size = New System.Drawing.Size(157, 17)
-        Me.NameLabel.TabIndex = 2
-        Me.NameLabel.Text = "Coût de l'objet :"
+        Me.CostInputLabel.AutoSize = True
+        Me.CostInputLabel.Location = New System.Drawing.Point(6, 102)
+        Me.CostInputLabel.Name = "CostInputLabel"
+        Me.CostInputLabel.Size = New System.Drawing.Size(157, 17)
+        Me.CostInputLabel.TabIndex = 2
+        Me.CostInputLabel.Text = "Coût de l'objet :"
         '
         'NameTextBox
         '
@@ -257,8 +257,8 @@ Partial Class Form1
     Friend WithEvents ItemGroup As System.Windows.Forms.GroupBox
     Friend WithEvents ExitButton As System.Windows.Forms.Button
     Friend WithEvents SaveButton As System.Windows.Forms.Button
-    Friend WithEvents HintLabel As System.Windows.Forms.Label
-    Friend WithEvents NameLabel As System.Windows.Forms.Label
+    Friend WithEvents SavedInputLabel As System.Windows.Forms.Label
+    Friend WithEvents CostInputLabel As System.Windows.Forms.Label
     Friend WithEvents NameTextBox As System.Windows.Forms.TextBox
     Friend WithEvents ItemLabel As System.Windows.Forms.Label
     Friend WithEvents CostInput As System.Windows.Forms.NumericUpDown
