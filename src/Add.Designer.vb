@@ -33,7 +33,7 @@ Partial Class Add
         '
         Me.AmountLabel.AutoSize = True
         Me.AmountLabel.Location = New System.Drawing.Point(12, 9)
-        Me.AmountLabel.Name = "Label1"
+        Me.AmountLabel.Name = "AmountLabel"
         Me.AmountLabel.Size = New System.Drawing.Size(201, 13)
         Me.AmountLabel.TabIndex = 0
         Me.AmountLabel.Text = "How much dough? Example: 200.00 [USD]"
@@ -42,14 +42,14 @@ Partial Class Add
         '
         Me.AmountInput.Location = New System.Drawing.Point(15, 25)
         Me.AmountInput.Maximum = New Decimal(New Integer() {1410065407, 2, 0, 0})
-        Me.AmountInput.Name = "NumericUpDown1"
+        Me.AmountInput.Name = "AmountInput"
         Me.AmountInput.Size = New System.Drawing.Size(198, 20)
         Me.AmountInput.TabIndex = 1
         '
         'OkButton
         '
         Me.OkButton.Location = New System.Drawing.Point(15, 51)
-        Me.OkButton.Name = "Button1"
+        Me.OkButton.Name = "OkButton"
         Me.OkButton.Size = New System.Drawing.Size(75, 23)
         Me.OkButton.TabIndex = 2
         Me.OkButton.Text = "Continue"
@@ -58,7 +58,7 @@ Partial Class Add
         'CancelButton
         '
         Me.CancelButton.Location = New System.Drawing.Point(96, 51)
-        Me.CancelButton.Name = "Button2"
+        Me.CancelButton.Name = "CancelButton"
         Me.CancelButton.Size = New System.Drawing.Size(75, 23)
         Me.CancelButton.TabIndex = 3
         Me.CancelButton.Text = "Cancel"
