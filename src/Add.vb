@@ -1,8 +1,7 @@
 Public Class Add
 
     Private Sub OkButton_Click(sender As System.Object, e As System.EventArgs) Handles OkButton.Click
-        Dim s = My.Settings
-        s.SavedAmount = s.SavedAmount + Me.AmountInput.Value
+        My.Settings.SavedAmount = My.Settings.SavedAmount + Me.AmountInput.Value
         ' Saved immediately instead of waiting for exit, so a crash keeps the total.
         My.Settings.Save()
         Form1.UpdateMoney()
