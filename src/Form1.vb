@@ -74,7 +74,7 @@ Public Class Form1
             ' ProgressBar keeps its default range 0 to 100, so a zero cost or savings above cost
             ' throws here. The catch then leaves the bar and label as they were, and the checks
             ' below set 100 once enough is saved, e.g. 150 of 100.
-            ProgressIndicator.Value = Convert.ToInt32(Math.Truncate(ItemStore.GetInstance().SavedAmount / ItemStore.GetInstance().Cost * 100))
+            ProgressIndicator.Value = Math.Truncate(ItemStore.GetInstance().SavedAmount / ItemStore.GetInstance().Cost * 100)
             PercentLabel.Text = Math.Truncate(ItemStore.GetInstance().SavedAmount / ItemStore.GetInstance().Cost * 100) & " % objectifs atteints"
         Catch ex As Exception
 
